@@ -122,6 +122,7 @@ Partial Class outdoors
         AutoScaleMode = AutoScaleMode.Font
         ClientSize = New Size(1292, 900)
         Controls.Add(TabControl1)
+        Font = New Font("Segoe UI", 9F)
         Icon = CType(resources.GetObject("$this.Icon"), Icon)
         Name = "outdoors"
         StartPosition = FormStartPosition.CenterScreen
