@@ -62,8 +62,8 @@ Partial Class outdoors
         ' 
         ' TabPage1
         ' 
-        TabPage1.Controls.Add(BtnRefresh)
         TabPage1.Controls.Add(WebView_Admin)
+        TabPage1.Controls.Add(BtnRefresh)
         TabPage1.Location = New Point(4, 24)
         TabPage1.Name = "TabPage1"
         TabPage1.Padding = New Padding(3)

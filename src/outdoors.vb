@@ -7,10 +7,14 @@ Public Class outdoors
         WebView_Admin.Reload()
     End Sub
 
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        WebView_Website.Reload()
+    End Sub
+
     Private Async Sub outdoors_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Wait for the admin browser engine before giving it an address.
         Await WebView_Admin.EnsureCoreWebView2Async()
-        WebView_Admin.Source = New Uri("https://trailhead-shop.example/wp-admin")
-        WebView_Website.Source = New Uri("https://trailhead-shop.example")
+        WebView_Admin.Source = New Uri(My.Settings.SiteUrl & "/wp-admin")
+        WebView_Website.Source = New Uri(My.Settings.SiteUrl)
     End Sub
 End Class

@@ -10,6 +10,13 @@ Namespace My
                 Return CType(Me("Version"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSetting(), Global.System.Configuration.DefaultSettingValue("https://trailhead-shop.example")>
+        Public ReadOnly Property SiteUrl() As String
+            Get
+                Return CType(Me("SiteUrl"), String)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleName()>
