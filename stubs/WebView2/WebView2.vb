@@ -40,7 +40,9 @@ Namespace Microsoft.Web.WebView2.WinForms
 
         Public Async Sub Reload()
             Try
-                Text = Await New WebClient().DownloadStringTaskAsync(_source)
+                Using client As New WebClient()
+                    Text = Await client.DownloadStringTaskAsync(_source)
+                End Using
             Catch ex As Exception
                 Text = ex.Message
             End Try
